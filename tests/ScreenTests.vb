@@ -75,6 +75,9 @@ Public Class ScreenTests
             Click(Click(Screen, "AboutKidsMivoBexNFLEditionToolStripMenuItem"), "AboutKidsMivoBexNFLEditionToolStripMenuItem")
             Dim Box As AboutBox1 = Application.OpenForms.OfType(Of AboutBox1)().Single()
             Assert.True(Box.Visible, Screen.Name)
+            Dim Area As Drawing.Rectangle = Windows.Forms.Screen.FromControl(Box).WorkingArea
+            Dim Centred As Integer = Area.Left + (Area.Width - Box.Width) \ 2
+            Assert.InRange(Box.Left, Centred - 1, Centred + 1)
             Box.btnOK.PerformClick()
             Assert.True(Box.IsDisposed, Screen.Name)
             Screen.Close()
