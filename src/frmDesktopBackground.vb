@@ -55,171 +55,171 @@ Public Class frmDesktopBackground
     ''' embedded resource and is never read from this folder.
     ''' </summary>
     Private Sub btnBears_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBears.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\bears.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\bears.bmp"
 
         ' Applies immediately on click, so OK and Cancel cannot undo it.
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnbroncos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbroncos.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\broncos.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\broncos.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnbrowns_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbrowns.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\browns.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\browns.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnbucs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbucs.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\bucs.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\bucs.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnchargers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnchargers.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\chargers.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\chargers.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnchiefs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnchiefs.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\chiefs.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\chiefs.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btncolts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncolts.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\colts.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\colts.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btncowboys_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncowboys.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\cowboys.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\cowboys.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btndolphins_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndolphins.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\dolphins.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\dolphins.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btneagles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btneagles.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\eagles.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\eagles.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnjaguars_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnjaguars.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\jaguars.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\jaguars.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnjets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnjets.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\jets.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\jets.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnlions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnlions.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\lions.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\lions.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnpackers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnpackers.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\packers.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\packers.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnprimetime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnprimetime.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\primetime.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\primetime.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnraiders_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnraiders.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\raiders.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\raiders.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnrams_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnrams.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\rams.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\rams.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnrice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnrice.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\rice.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\rice.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnsaints_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsaints.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\saints.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\saints.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnseahawks_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnseahawks.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\seahawks.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\seahawks.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnsf49ers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsf49ers.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\sf49ers.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\sf49ers.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
@@ -227,26 +227,26 @@ Public Class frmDesktopBackground
     ''' The file name uses "2" although the button text reads "steelers II".
     ''' </summary>
     Private Sub btnsteelers2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsteelers2.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\steelers2.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\steelers2.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btnsteelers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsteelers.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\steelers.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\steelers.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
     Private Sub btntitans_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btntitans.Click
-        Dim cmpt_strWallPaper As String
-        cmpt_strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\titans.bmp"
+        Dim strWallPaper As String
+        strWallPaper = "c:\share\kids mivobex nfl edition\wallpaper\titans.bmp"
 
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, cmpt_strWallPaper, SPIF_UPDATEINIFILE)
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, strWallPaper, SPIF_UPDATEINIFILE)
 
     End Sub
 
