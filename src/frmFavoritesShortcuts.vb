@@ -152,7 +152,7 @@ Public Class frmFavoritesShortcuts
         CreateShortcut("Fan Ball NFL", "http://www.fanball.com/football/arena.cfm")
     End Sub
 
-    Private Sub frmDesktopShortcuts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFavoritesShortcuts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
